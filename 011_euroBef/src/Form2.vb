@@ -1,0 +1,35 @@
+Imports System.Math
+Public Class Form2
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    ''' <summary>
+    ''' The base Handles clause already routes each click to this override.
+    ''' </summary>
+    Public Overrides Sub cmdOk_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim negStatus As Double
+
+        'frf
+        Dim frfStatus As Double
+
+        ' Runs first, so BEF is shown even when CDbl below throws on non-numeric text.
+        MyBase.cmdOk_Click(sender, e)
+
+        'Calculate Neg
+        negStatus = CDbl(txtEuro.Text) * 2.20371
+        txtNeg.Text = CStr(negStatus)
+
+        'Calculate FrF
+        frfStatus = CDbl(txtEuro.Text) * 6.55957
+        txtFrf.Text = CStr(frfStatus)
+
+    End Sub
+End Class
