@@ -1,7 +1,7 @@
 ' Stand-in for the Jet OLE DB provider, which Mono lacks: only the members that eersteOefening's
-' form uses. Fill hands on to SQLite (Mono.Data.Sqlite): it loads the SQL text file named after the
-' connection string's Data Source (Bieren.mdb: Bieren.sql) from the program's own folder into a
-' database in memory, runs the command's own text there and fills through the table mappings.
+' form uses. Fill hands on to SQLite (Mono.Data.Sqlite): it loads the tables of the XML file named
+' after the connection string's Data Source (Bieren.mdb: Bieren.xml), from the program's own folder,
+' into a database in memory, runs the command's own text there and fills through the table mappings.
 Imports System.Data.Common
 Imports System.IO
 Imports Mono.Data.Sqlite
@@ -30,9 +30,23 @@ Namespace Global.System.Data.OleDb
             Dim folder As String = AppDomain.CurrentDomain.BaseDirectory
             Using con As New SqliteConnection("Data Source=:memory:")
                 con.Open()
-                Using load As New SqliteCommand(File.ReadAllText(Path.Combine(folder, Path.ChangeExtension(name, ".sql"))), con)
-                    load.ExecuteNonQuery()
-                End Using
+                Dim data As New DataSet()
+                data.ReadXml(Path.Combine(folder, Path.ChangeExtension(name, ".xml")))
+                For Each table As DataTable In data.Tables
+                    Dim columns As String() = table.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray()
+                    Using create As New SqliteCommand("CREATE TABLE " & table.TableName & " (" & String.Join(", ", columns) & ")", con)
+                        create.ExecuteNonQuery()
+                    End Using
+                    Using insert As New SqliteCommand("INSERT INTO " & table.TableName & " VALUES (@" & String.Join(", @", columns) & ")", con)
+                        For Each row As DataRow In table.Rows
+                            insert.Parameters.Clear()
+                            For Each column As String In columns
+                                insert.Parameters.AddWithValue("@" & column, row(column))
+                            Next
+                            insert.ExecuteNonQuery()
+                        Next
+                    End Using
+                Next
                 Using cmd As New SqliteCommand(SelectCommand.CommandText, con), reader As IDataReader = cmd.ExecuteReader()
                     Return Fill(dataSet, "Table", reader, 0, 0)
                 End Using
