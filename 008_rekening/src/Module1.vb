@@ -19,9 +19,9 @@ Module Module1
         output &= vbCrLf & vbCrLf & "zichtrekening:" & vbCrLf & "-----------------" & vbCrLf
         Dim zichtrekening001 As New zichtrekening(200)
 
-        output &= "nummer: " & rekening001.nummerProp & vbCrLf _
-        & "saldo: " & rekening001.saldoProp _
-        & vbCrLf & "creatiedatum: " & rekening001.creatieProp _
+        output &= "nummer: " & zichtrekening001.nummerProp & vbCrLf _
+        & "saldo: " & zichtrekening001.saldoProp _
+        & vbCrLf & "creatiedatum: " & zichtrekening001.creatieProp _
         & vbCrLf & "Maximum krediet: " & zichtrekening001.maxkredietProp
 
         '----------------------------------------------------------------------------------------------------
@@ -30,9 +30,9 @@ Module Module1
 
         Dim spaarrekening001 As New Spaarrekening(6)
 
-        output = output & "nummer: " & rekening001.nummerProp & vbCrLf _
-                       & "saldo: " & rekening001.saldoProp _
-                       & vbCrLf & "creatiedatum: " & rekening001.creatieProp _
+        output = output & "nummer: " & spaarrekening001.nummerProp & vbCrLf _
+                       & "saldo: " & spaarrekening001.saldoProp _
+                       & vbCrLf & "creatiedatum: " & spaarrekening001.creatieProp _
                        & vbCrLf & "intrest: " & spaarrekening001.intrestProp
         ' The balance goes from 500 to 1000, and only the last section shows the new value.
         rekening001.storten(500)
