@@ -31,8 +31,11 @@ Partial Public Class ColorForm
     End Sub
 
     Private Sub cmdTonen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTonen.Click
-        ' Each conversion throws unless its box holds a value from 0 to 255.
-        BackColor = Color.FromArgb(CType(txtRood.Text, Byte), CType(txtGroen.Text, Byte), CType(txtBlauw.Text, Byte))
+        ' ValidateChildren flags each box that holds no value from 0 to 255; only when none is
+        ' flagged are the three converted.
+        If ValidateChildren() Then
+            BackColor = Color.FromArgb(CType(txtRood.Text, Byte), CType(txtGroen.Text, Byte), CType(txtBlauw.Text, Byte))
+        End If
     End Sub
 
     Private Sub cmdSluiten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSluiten.Click
