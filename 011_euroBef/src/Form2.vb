@@ -20,15 +20,15 @@ Public Class Form2
         'frf
         Dim frfStatus As Double
 
-        ' Runs first, so BEF is shown even when CDbl below throws on non-numeric text.
+        ' Shows BEF; Neg and FrF below read the box with Val as it does.
         MyBase.cmdOk_Click(sender, e)
 
         'Calculate Neg
-        negStatus = CDbl(txtEuro.Text) * 2.20371
+        negStatus = Val(txtEuro.Text) * 2.20371
         txtNeg.Text = CStr(negStatus)
 
         'Calculate FrF
-        frfStatus = CDbl(txtEuro.Text) * 6.55957
+        frfStatus = Val(txtEuro.Text) * 6.55957
         txtFrf.Text = CStr(frfStatus)
 
     End Sub
