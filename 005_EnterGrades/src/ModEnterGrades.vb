@@ -33,12 +33,10 @@ Module ModEnterGrades
                 Case 60 To 69
                     Console.WriteLine("Letter Grade: D" & vbCrLf)
                     countD = countD + 1    ' If between 60 and 69 count as D
-                ' Scores 1 through 9 match no Case and are rejected below, unlike 0.
-                Case 0, 10 To 59
+                Case 0 To 59
                     Console.WriteLine("Letter Grade: F" & vbCrLf)
-                    countF = countF + 1   ' If 0 or between 10 and 59 count as F
-                ' Reached for negatives other than -1, scores above 100 and 1 through 9; nothing
-                ' is counted.
+                    countF = countF + 1   ' If between 0 and 59 count as F
+                ' Reached for negatives other than -1 and scores above 100; nothing is counted.
                 Case Else
                     Console.WriteLine("Invalid Input. Please enter a valid grade." & vbCrLf)
             End Select
