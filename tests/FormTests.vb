@@ -72,6 +72,11 @@ Public Class FormTests
     <Fact>
     Public Sub ColorMixerShowsColour()
         Dim form = ColorMixer()
+        Dim before = form.BackColor
+        form.Controls("txtBlauw").Text = ""
+        Click(form, "cmdTonen")
+        Assert.Equal(before, form.BackColor)
+        form.Controls("txtBlauw").Text = "0"
         Click(form, "cmdTonen")
         Assert.Equal(Color.Red.ToArgb(), form.BackColor.ToArgb())
         CloseColorMixer(form)
@@ -139,6 +144,9 @@ Public Class FormTests
         Assert.Equal(403.399D.ToString(), form.Controls("txtBef").Text)
         Assert.Equal(CStr(22.0371), form.Controls("txtNeg").Text)
         Assert.Equal(CStr(65.5957), form.Controls("txtFrf").Text)
+        form.Controls("txtEuro").Text = ""
+        Click(form, "cmdOk")
+        Assert.Equal({"0", "0", "0"}, {form.Controls("txtBef").Text, form.Controls("txtNeg").Text, form.Controls("txtFrf").Text})
         form.Close()
     End Sub
 End Class

@@ -29,8 +29,10 @@ Public Class ModuleTests
         Dim shown = Answer(Sub() Run("rekening"))
         Assert.Single(shown)
         Assert.StartsWith("rekening: rekening: " & vbCrLf & "-----------------" & vbCrLf & "nummer: 1" & vbCrLf & "saldo: 500" & vbCrLf, shown(0))
-        Assert.Contains("Maximum krediet: 200", shown(0))
-        Assert.Contains("intrest: 6", shown(0))
+        ' The current and savings accounts show their own number, balance and date.
+        Dim own = "-----------------" & vbCrLf & "nummer: 0" & vbCrLf & "saldo: 0" & vbCrLf & "creatiedatum: " & Date.Today & vbCrLf
+        Assert.Contains("zichtrekening:" & vbCrLf & own & "Maximum krediet: 200", shown(0))
+        Assert.Contains("spaarrekening:" & vbCrLf & own & "intrest: 6", shown(0))
         Assert.EndsWith("na het sorten: " & vbCrLf & "-----------------" & vbCrLf & "saldo: 1000", shown(0))
     End Sub
 
@@ -52,8 +54,8 @@ Public Class ModuleTests
     Public Sub EnterGradesGivesLettersAndTotals()
         Dim output = Grades(String.Join(vbLf, "100", "95", "85", "75", "65", "0", "5", "101", "-2", "-1", ""))
         Assert.Contains("Perfect Score!" & vbCrLf & "Letter grade: A", output)
-        Assert.Equal(3, output.Split({"Invalid Input. Please enter a valid grade."}, StringSplitOptions.None).Length - 1)
-        Assert.EndsWith("Totals for each letter grade are: " & vbCrLf & "A: 2" & vbCrLf & "B: 1" & vbCrLf & "C: 1" & vbCrLf & "D: 1" & vbCrLf & "F: 1" & Environment.NewLine, output)
+        Assert.Equal(2, output.Split({"Invalid Input. Please enter a valid grade."}, StringSplitOptions.None).Length - 1)
+        Assert.EndsWith("Totals for each letter grade are: " & vbCrLf & "A: 2" & vbCrLf & "B: 1" & vbCrLf & "C: 1" & vbCrLf & "D: 1" & vbCrLf & "F: 2" & Environment.NewLine, output)
     End Sub
 
     <Fact>
