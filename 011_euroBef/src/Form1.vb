@@ -16,15 +16,14 @@ Public Class Form1
 
     Public Overridable Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
 
-        Dim temp As Decimal
-        Dim neg As Decimal
+        Dim euro As Decimal
+        Dim bef As Decimal
 
 		' Val reads only the leading number, so "abc" gives 0 and "2,5" gives 2.
-		temp = Val(txtEuro.Text)
-		neg = Val(txtEuro.Text)
+		euro = Val(txtEuro.Text)
         ' Example: 10 euro gives 403.399 BEF.
-        neg = temp * 40.3399
-        txtBef.Text = neg.ToString()
+        bef = euro * 40.3399
+        txtBef.Text = bef.ToString()
 
     End Sub
 

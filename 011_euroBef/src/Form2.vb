@@ -15,21 +15,14 @@ Public Class Form2
     ''' The base Handles clause already routes each click to this override.
     ''' </summary>
     Public Overrides Sub cmdOk_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim negStatus As Double
-
-        'frf
-        Dim frfStatus As Double
-
         ' Shows BEF; Neg and FrF below read the box with Val as it does.
         MyBase.cmdOk_Click(sender, e)
 
         'Calculate Neg
-        negStatus = Val(txtEuro.Text) * 2.20371
-        txtNeg.Text = CStr(negStatus)
+        txtNeg.Text = CStr(Val(txtEuro.Text) * 2.20371)
 
         'Calculate FrF
-        frfStatus = Val(txtEuro.Text) * 6.55957
-        txtFrf.Text = CStr(frfStatus)
+        txtFrf.Text = CStr(Val(txtEuro.Text) * 6.55957)
 
     End Sub
 End Class
