@@ -15,16 +15,16 @@ Partial Public Class ColorForm
         System.Windows.Forms.Application.Run(New ColorForm)
     End Sub
 
-    Public Sub txtAlgemeen_Validated(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtBlauw.Validating, txtGroen.Validating, txtRood.Validating
+    Public Sub txtAlgemeen_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtBlauw.Validating, txtGroen.Validating, txtRood.Validating
         Dim txt As TextBox = CType(sender, TextBox)
         Try
             Dim B As Byte
             ' Implicit conversion to Byte throws on empty, non-numeric or out-of-range text such
             ' as 256, and the catch flags it.
             B = txt.Text
-            ErrorProviderKleur.SetError(CType(sender, Control), "")
+            ErrorProviderKleur.SetError(txt, "")
         Catch ex As Exception
-            ErrorProviderKleur.SetError(CType(sender, Control), "tik een getal tussen 0 en 255")
+            ErrorProviderKleur.SetError(txt, "tik een getal tussen 0 en 255")
             ' Cancelling keeps focus in the box until the value is corrected.
             e.Cancel = True
         End Try
