@@ -22,7 +22,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblBrouwers.Click
+    Private Sub lblBrouwers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblBrouwers.Click
 
     End Sub
 
