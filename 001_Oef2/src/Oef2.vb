@@ -49,8 +49,7 @@ Public Class Oef2
     'blauwe voorgrondkleur
     Private Sub btnBlauw_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBlauw.CheckedChanged
 
-        ' This has the same effect as voorgrondblauw, which the menu uses.
-        lblTestGUI.ForeColor = Color.Blue
+        voorgrondblauw()
 
     End Sub
 
